@@ -11,6 +11,13 @@ Module Ui
         Return True
     End Function
 
+    ''' <summary>Closes every open window, so that a program's message loop ends.</summary>
+    Sub CloseAll()
+        For Each f In Application.OpenForms.Cast(Of Form)().ToList()
+            f.Close()
+        Next
+    End Sub
+
     ''' <summary>Runs the action and closes each notice (MsgBox) it opens; returns their texts.</summary>
     Function Notices(action As Action) As List(Of String)
         Dim texts As New List(Of String)
