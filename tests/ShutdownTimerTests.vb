@@ -38,17 +38,12 @@ Public Class ShutdownTimerTests
     <Fact>
     Public Sub StartShowsSelectionAndHidesCountdown()
         Dim selection = False, countdown = True, title = ""
-        Dim probe As New Timer With {.Interval = 200}
-        AddHandler probe.Tick,
+        WhileRunning(Sub() Shutdown_Timer.My.MyApplication.Main(New String() {}),
             Sub()
-                probe.Stop()
                 selection = Program.Forms.Menü.GroupBoxsek.Visible
                 countdown = Program.Forms.Menü.GroupBoxcount.Visible
                 title = Program.Forms.Menü.Text
-                CloseAll()
-            End Sub
-        probe.Start()
-        Shutdown_Timer.My.MyApplication.Main(New String() {})
+            End Sub)
         Assert.Equal("Shutdown Timer", title)
         Assert.True(selection)
         Assert.False(countdown)
@@ -148,18 +143,13 @@ Public Class ShutdownTimerTests
     <Fact>
     Public Sub InfofeldExitEndsTheProgram()
         Dim menuClosed = False, infofeldClosed = False
-        Dim probe As New Timer With {.Interval = 200}
-        AddHandler probe.Tick,
+        WhileRunning(Sub() Shutdown_Timer.My.MyApplication.Main(New String() {}),
             Sub()
-                probe.Stop()
                 Dim menu = StartCountdown(0, 1, 0)
                 Program.Forms.Infofeld.exit_app.PerformClick()
                 menuClosed = menu.IsDisposed
                 infofeldClosed = Not Program.Forms.Infofeld.Visible
-                CloseAll()
-            End Sub
-        probe.Start()
-        Shutdown_Timer.My.MyApplication.Main(New String() {})
+            End Sub)
         Assert.True(menuClosed)
         Assert.True(infofeldClosed)
     End Sub

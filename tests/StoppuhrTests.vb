@@ -22,17 +22,12 @@ Public Class StoppuhrTests
     <Fact>
     Public Sub StartShowsTitleAndZeros()
         Dim title = "", border = FormBorderStyle.Sizable, shown = ""
-        Dim probe As New Timer With {.Interval = 200}
-        AddHandler probe.Tick,
+        WhileRunning(Sub() Stoppuhr.My.MyApplication.Main(New String() {}),
             Sub()
-                probe.Stop()
                 title = Program.Forms.Form1.Theme1.Text
                 border = Program.Forms.Form1.FormBorderStyle
                 shown = Display(Program.Forms.Form1)
-                CloseAll()
-            End Sub
-        probe.Start()
-        Stoppuhr.My.MyApplication.Main(New String() {})
+            End Sub)
         Assert.Equal("Stoppuhr", title)
         Assert.Equal(FormBorderStyle.None, border)
         Assert.Equal("00 00 00 00 bar 0", shown)

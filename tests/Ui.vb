@@ -18,6 +18,19 @@ Module Ui
         Next
     End Sub
 
+    ''' <summary>Runs a program's start; once its window is up, look runs, then every window closes.</summary>
+    Sub WhileRunning(start As Action, look As Action)
+        Dim probe As New Timer With {.Interval = 200}
+        AddHandler probe.Tick,
+            Sub()
+                probe.Stop()
+                look()
+                CloseAll()
+            End Sub
+        probe.Start()
+        start()
+    End Sub
+
     ''' <summary>Runs the action and closes each notice (MsgBox) it opens; returns their texts.</summary>
     Function Notices(action As Action) As List(Of String)
         Dim texts As New List(Of String)
