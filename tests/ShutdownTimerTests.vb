@@ -118,17 +118,23 @@ Public Class ShutdownTimerTests
 
     <Fact>
     Public Sub AbbrechenStopsTheDialogAndAbortsShutdown()
-        Dim dialog = Program.Forms.Sicherheitsfrage
-        Dim clicker As New Timer With {.Interval = 50}
-        Dim deadline = DateTime.Now.AddSeconds(10)
-        AddHandler clicker.Tick, Sub() If dialog.zeitanzeige.Text = "15" OrElse DateTime.Now > deadline Then clicker.Stop() : dialog.Button1.PerformClick()
-        clicker.Start()
-        Dim texts = Notices(Sub() dialog.ShowDialog())
-        Assert.Equal({"Erfolgreich Abgebrochen"}, texts)
-        Assert.True(Logged("/stubs/C:/Windows/System32/shutdown.exe -A"))
-        Assert.Equal("X", dialog.zeitanzeige.Text)
-        Assert.False(dialog.Timer1.Enabled)
-        Assert.False(dialog.Visible)
+        ' Once during the 15 seconds, once in the last second after 0.
+        For Each moment In {"15", "0"}
+            Dim dialog = Program.Forms.Sicherheitsfrage
+            If moment = "0" Then dialog.Timer1.Interval = 10
+            Dim clicker As New Timer With {.Interval = 50}
+            Dim deadline = DateTime.Now.AddSeconds(10)
+            AddHandler clicker.Tick, Sub() If dialog.zeitanzeige.Text = moment OrElse DateTime.Now > deadline Then clicker.Stop() : dialog.Button1.PerformClick()
+            clicker.Start()
+            Dim texts = Notices(Sub() dialog.ShowDialog())
+            Assert.Equal({"Erfolgreich Abgebrochen"}, texts)
+            Assert.True(Logged("/stubs/C:/Windows/System32/shutdown.exe -A"))
+            Assert.Equal("X", dialog.zeitanzeige.Text)
+            Assert.False(dialog.Timer1.Enabled)
+            Assert.False(dialog.Visible)
+            Assert.False(WaitUntil(Function() IO.File.ReadAllLines(LogFile).Any(Function(line) line.EndsWith("-f -s")), 1.5), moment)
+            Program.Forms.Sicherheitsfrage = Nothing
+        Next
     End Sub
 
     <Fact>

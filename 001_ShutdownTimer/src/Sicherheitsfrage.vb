@@ -38,9 +38,9 @@ Public Class Sicherheitsfrage
             Case 4 : zeitanzeige.Text = 3
             Case 3 : zeitanzeige.Text = 2
             Case 2 : zeitanzeige.Text = 1 : Label3.Text = "Sekunde."
-            ' At 1 the timer stops; one second later shutdown.exe forces a shutdown, about 17
-            ' seconds after load.
-            Case 1 : Timer1.Stop() : zeitanzeige.Text = 0 : Label3.Text = "Sekunden." : Await Task.Delay(1000) : Shell("shutdown.exe -f -s", AppWinStyle.MinimizedFocus)
+            ' At 1 the timer stops; one second later, unless ABBRECHEN has shown "X", shutdown.exe
+            ' forces a shutdown, about 17 seconds after load.
+            Case 1 : Timer1.Stop() : zeitanzeige.Text = 0 : Label3.Text = "Sekunden." : Await Task.Delay(1000) : If zeitanzeige.Text <> "X" Then Shell("shutdown.exe -f -s", AppWinStyle.MinimizedFocus)
 
         End Select
 
