@@ -16,9 +16,9 @@ Public Class ShutdownTimerTests
         Program.Forms.Menü = Nothing
     End Sub
 
-    ''' <summary>Whether a call ending so has reached the shutdown stand-in.</summary>
-    Private Shared Function Logged(ending As String) As Boolean
-        Return WaitUntil(Function() IO.File.Exists(LogFile) AndAlso IO.File.ReadAllLines(LogFile).Any(Function(line) line.EndsWith(ending)))
+    ''' <summary>Whether a call ending so has reached the shutdown stand-in within the time.</summary>
+    Private Shared Function Logged(ending As String, Optional seconds As Double = 5) As Boolean
+        Return WaitUntil(Function() IO.File.Exists(LogFile) AndAlso IO.File.ReadAllLines(LogFile).Any(Function(line) line.EndsWith(ending)), seconds)
     End Function
 
     Private Shared Function Shown(menu As Menü) As String
@@ -132,7 +132,7 @@ Public Class ShutdownTimerTests
             Assert.Equal("X", dialog.zeitanzeige.Text)
             Assert.False(dialog.Timer1.Enabled)
             Assert.False(dialog.Visible)
-            Assert.False(WaitUntil(Function() IO.File.ReadAllLines(LogFile).Any(Function(line) line.EndsWith("-f -s")), 1.5), moment)
+            Assert.False(Logged("/stubs/shutdown.exe -f -s", 1.5), moment)
             Program.Forms.Sicherheitsfrage = Nothing
         Next
     End Sub
