@@ -25,8 +25,8 @@ Partial Class Menü
         Me.components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Menü))
         Me.GroupBoxcount = New System.Windows.Forms.GroupBox()
-        Me.lol1 = New System.Windows.Forms.Label()
-        Me.lol2 = New System.Windows.Forms.Label()
+        Me.doppelpunkt1_l = New System.Windows.Forms.Label()
+        Me.doppelpunkt2_l = New System.Windows.Forms.Label()
         Me.Sekunden_l = New System.Windows.Forms.Label()
         Me.minuten_l = New System.Windows.Forms.Label()
         Me.stunden_l = New System.Windows.Forms.Label()
@@ -50,8 +50,8 @@ Partial Class Menü
         '
         'GroupBoxcount
         '
-        Me.GroupBoxcount.Controls.Add(Me.lol1)
-        Me.GroupBoxcount.Controls.Add(Me.lol2)
+        Me.GroupBoxcount.Controls.Add(Me.doppelpunkt1_l)
+        Me.GroupBoxcount.Controls.Add(Me.doppelpunkt2_l)
         Me.GroupBoxcount.Controls.Add(Me.Sekunden_l)
         Me.GroupBoxcount.Controls.Add(Me.minuten_l)
         Me.GroupBoxcount.Controls.Add(Me.stunden_l)
@@ -64,25 +64,25 @@ Partial Class Menü
         Me.GroupBoxcount.TabStop = False
         Me.GroupBoxcount.Text = "Countdown"
         '
-        'lol1
+        'doppelpunkt1_l
         '
-        Me.lol1.AutoSize = True
-        Me.lol1.Font = New System.Drawing.Font("Verdana", 18.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lol1.Location = New System.Drawing.Point(72, 38)
-        Me.lol1.Name = "lol1"
-        Me.lol1.Size = New System.Drawing.Size(23, 29)
-        Me.lol1.TabIndex = 8
-        Me.lol1.Text = ":"
+        Me.doppelpunkt1_l.AutoSize = True
+        Me.doppelpunkt1_l.Font = New System.Drawing.Font("Verdana", 18.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.doppelpunkt1_l.Location = New System.Drawing.Point(72, 38)
+        Me.doppelpunkt1_l.Name = "doppelpunkt1_l"
+        Me.doppelpunkt1_l.Size = New System.Drawing.Size(23, 29)
+        Me.doppelpunkt1_l.TabIndex = 8
+        Me.doppelpunkt1_l.Text = ":"
         '
-        'lol2
+        'doppelpunkt2_l
         '
-        Me.lol2.AutoSize = True
-        Me.lol2.Font = New System.Drawing.Font("Verdana", 18.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lol2.Location = New System.Drawing.Point(133, 38)
-        Me.lol2.Name = "lol2"
-        Me.lol2.Size = New System.Drawing.Size(23, 29)
-        Me.lol2.TabIndex = 7
-        Me.lol2.Text = ":"
+        Me.doppelpunkt2_l.AutoSize = True
+        Me.doppelpunkt2_l.Font = New System.Drawing.Font("Verdana", 18.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.doppelpunkt2_l.Location = New System.Drawing.Point(133, 38)
+        Me.doppelpunkt2_l.Name = "doppelpunkt2_l"
+        Me.doppelpunkt2_l.Size = New System.Drawing.Size(23, 29)
+        Me.doppelpunkt2_l.TabIndex = 7
+        Me.doppelpunkt2_l.Text = ":"
         '
         'Sekunden_l
         '
@@ -231,8 +231,8 @@ Partial Class Menü
     End Sub
 
     Friend WithEvents GroupBoxcount As GroupBox
-    Friend WithEvents lol1 As Label
-    Friend WithEvents lol2 As Label
+    Friend WithEvents doppelpunkt1_l As Label
+    Friend WithEvents doppelpunkt2_l As Label
     Friend WithEvents Sekunden_l As Label
     Friend WithEvents minuten_l As Label
     Friend WithEvents stunden_l As Label
