@@ -59,7 +59,7 @@ Public Class StoppuhrTests
         Assert.True(WaitUntil(Function() form.Sekunden_label.Text = "1", 3))
         form.Reset_button.PerformClick()
         Assert.Equal("00 00 00 00 bar 0", Display(form))
-        Assert.False(form.Sek.Enabled Or form.millisek.Enabled Or form.min.Enabled Or form.nanosekunden.Enabled)
+        Assert.False(form.Sek.Enabled Or form.millisek.Enabled Or form.min.Enabled Or form.hundertstel.Enabled)
     End Sub
 
     <Fact>

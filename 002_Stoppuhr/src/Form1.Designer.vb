@@ -26,7 +26,7 @@ Partial Class Form1
         Me.Sek = New System.Windows.Forms.Timer(Me.components)
         Me.millisek = New System.Windows.Forms.Timer(Me.components)
         Me.min = New System.Windows.Forms.Timer(Me.components)
-        Me.nanosekunden = New System.Windows.Forms.Timer(Me.components)
+        Me.hundertstel = New System.Windows.Forms.Timer(Me.components)
         Me.Theme1 = New Stoppuhr.Theme()
         Me.Bouton1 = New Stoppuhr.Bouton()
         Me.Group1 = New Stoppuhr.Group()
@@ -60,9 +60,9 @@ Partial Class Form1
         '
         Me.min.Interval = 60000
         '
-        'nanosekunden
+        'hundertstel
         '
-        Me.nanosekunden.Interval = 10
+        Me.hundertstel.Interval = 10
         '
         'Theme1
         '
@@ -339,5 +339,5 @@ End Sub
     Friend WithEvents Sek As Timer
     Friend WithEvents millisek As Timer
     Friend WithEvents min As Timer
-    Friend WithEvents nanosekunden As Timer
+    Friend WithEvents hundertstel As Timer
 End Class

@@ -25,14 +25,14 @@ Public Class Form1
         millisek.Start()
         Sek.Start()
         min.Start()
-        nanosekunden.Start()
+        hundertstel.Start()
     End Sub
 
     Private Sub STOP_button_Click(sender As Object, e As EventArgs) Handles STOP_button.Click
         millisek.Stop()
         Sek.Stop()
         min.Stop()
-        nanosekunden.Stop()
+        hundertstel.Stop()
     End Sub
 
     Private Sub millisek_Tick(sender As Object, e As EventArgs) Handles millisek.Tick
@@ -47,7 +47,7 @@ Public Class Form1
     ''' This 10 ms timer steps the ones digit. At x9 it falls back to x0, so only the millisek tick
     ''' (default 100 ms, +10) advances the tens.
     ''' </summary>
-    Private Sub nanosekunden_Tick(sender As Object, e As EventArgs) Handles nanosekunden.Tick
+    Private Sub hundertstel_Tick(sender As Object, e As EventArgs) Handles hundertstel.Tick
         millisekunden_label.Text += 1
         Select Case millisekunden_label.Text
             Case "9"
@@ -88,7 +88,7 @@ Public Class Form1
         millisek.Stop()
         Sek.Stop()
         min.Stop()
-        nanosekunden.Stop()
+        hundertstel.Stop()
         millisekunden_label.Text = "00"
         Sekunden_label.Text = "00"
         minuten_label.Text = "00"
@@ -106,7 +106,7 @@ Public Class Form1
         millisek.Stop()
         Sek.Stop()
         min.Stop()
-        nanosekunden.Stop()
+        hundertstel.Stop()
         millisekunden_label.Text = 0
 
         Await Task.Delay(100)
