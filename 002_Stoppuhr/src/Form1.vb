@@ -11,7 +11,7 @@ Public Class Form1
         ' Text is read as a number here, so "00" + 1 gives "1" with no leading zero.
         Sekunden_label.Text += 1
         millisekunden_label.Text = 0
-        If ProgressBar1.Value = 240 Then
+        If ProgressBar1.Value = ProgressBar1.Maximum Then
             ProgressBar1.Value = 0
 
         End If
@@ -50,8 +50,6 @@ Public Class Form1
     Private Sub hundertstel_Tick(sender As Object, e As EventArgs) Handles hundertstel.Tick
         millisekunden_label.Text += 1
         Select Case millisekunden_label.Text
-            Case "9"
-                millisekunden_label.Text = 0
             Case "9"
                 millisekunden_label.Text = 0
             Case "19"
