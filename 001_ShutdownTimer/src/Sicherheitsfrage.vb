@@ -18,11 +18,9 @@ Public Class Sicherheitsfrage
         Close()
     End Sub
     Private Async Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
-        Dim zeit As String
-        zeit = zeitanzeige.Text
         ' "--" means not started, so the first tick shows 15; tick n shows 16 minus n, and 1
         ' appears after 15 ticks.
-        Select Case zeit
+        Select Case zeitanzeige.Text
             Case "--" : zeitanzeige.Text = 15
             Case 15 : zeitanzeige.Text = 14
             Case 14 : zeitanzeige.Text = 13
