@@ -15,7 +15,7 @@ Public Class Infofeld
         Close()
     End Sub
 
-    Private Async Sub exit_app_Click(sender As Object, e As EventArgs) Handles exit_app.Click
+    Private Sub exit_app_Click(sender As Object, e As EventArgs) Handles exit_app.Click
         ' Closes Menü before this window; Button1 closes only this window.
         Menü.Close()
         Close()
